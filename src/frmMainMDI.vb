@@ -311,9 +311,9 @@ Public Class frmMainMDI
     End Sub
 
     Private Sub myLabelHandler_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs)
-        ' The form, not the label, is passed as sender, so the Label check in the click handler
-        ' fails. A double click places nothing and only brings the form to the front.
-        myLabelHandler_Click(Me, e)
+        ' A quick second click arrives as DoubleClick instead of Click, so it is handled as a click
+        ' on the same tile.
+        myLabelHandler_Click(sender, e)
     End Sub
 
     Private Sub myLabelHandler_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs)
@@ -324,6 +324,17 @@ Public Class frmMainMDI
     End Sub
 
 
+
+    Private Sub myLabelHandler_MouseDown(ByVal sender As Object, _
+                                        ByVal e As System.Windows.Forms.MouseEventArgs)
+        If TypeOf sender Is Label Then
+            m_Moving = True
+            ' Difference between the tile's Location and the screen position of the mouse, which
+            ' MouseMove adds back.
+            mysiPosun = New Point(DirectCast(sender, Label).Location.X - Control.MousePosition.X, _
+                                  DirectCast(sender, Label).Location.Y - Control.MousePosition.Y)
+        End If
+    End Sub
 
     Private Sub myLabelHandler_MouseMove(ByVal sender As Object, _
                                         ByVal e As System.Windows.Forms.MouseEventArgs)
