@@ -34,7 +34,46 @@ Public Class frmMainMDI
     Public m_Moving As Boolean
     Private m_ChildFormNumber As Integer
 
+    Public Sub New()
 
+        ' This call is required by the Windows Form Designer.
+        InitializeComponent()
+
+        ' The splash screen reads the title and version through the default instance on its own
+        ' thread before Load, so they and everything KresliButtons reads are set here.
+        MyApplicationTitle = My.Application.Info.Title
+        MyVersion = "Verze " & My.Application.Info.Version.ToString
+
+        ReDim FixedArray(49)
+        ' Entry 0 sorts before every name and never gets a tile; the books follow in biblical order.
+        BookArrayOT = New String() {"", "Genesis", "Exodus", "Leviticus", "Numeri", "Deuteronomium", _
+            "Jozue", "Soudců", "Rút", "1. Samuelova", "2. Samuelova", "1. Královská", "2. Královská", _
+            "1. Letopisů", "2. Letopisů", "Ezdráš", "Nehemjáš", "Ester", _
+            "Jób", "Žalmy", "Přísloví", "Kazatel", "Píseň písní", _
+            "Izajáš", "Jeremjáš", "Pláč", "Ezechiel", "Daniel", _
+            "Ozeáš", "Jóel", "Ámos", "Abdijáš", "Jonáš", "Micheáš", "Nahum", "Abakuk", "Sofonjáš", _
+            "Ageus", "Zacharjáš", "Malachiáš"}
+        BookArrayNT = New String() {"", "Matouš", "Marek", "Lukáš", "Jan", "Skutky apoštolů", _
+            "Římanům", "1. Korintským", "2. Korintským", "Galatským", "Efezským", "Filipským", _
+            "Koloským", "1. Tesalonickým", "2. Tesalonickým", "1. Timoteovi", "2. Timoteovi", _
+            "Titovi", "Filemonovi", "Židům", _
+            "Jakubův", "1. Petrův", "2. Petrův", "1. Janův", "2. Janův", "3. Janův", "Judův", _
+            "Zjevení Janovo"}
+
+        ' A tile is ButtW x ButtH with the name rotated; it fits between the row at 50 and Label2 at
+        ' 161. The horizontal sizes are the same tile turned.
+        ButtW = 25
+        ButtH = 110
+        ButtHHor = ButtW
+        ButtWHor = ButtH
+        Spac = 5
+        ' (Edge + ButtW) / 2 puts the hint's left edge at the middle of the next book's tile.
+        Edge = 20
+        ' Everything below the menu and tool strips is shifted by their height.
+        vshift = Me.MenuStrip.Height + Me.ToolStrip.Height
+        m_Location = New Point(5, 200)
+
+    End Sub
 
     Private Sub frmMainMDI_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
