@@ -1,0 +1,86 @@
+Imports System.Reflection
+
+Public Class StartTests
+
+    Private ReadOnly Title As String = GetType(frmMainMDI).Assembly.GetCustomAttribute(Of AssemblyTitleAttribute)().Title
+    Private ReadOnly Version As String = "Verze " & GetType(frmMainMDI).Assembly.GetName().Version.ToString()
+
+    <Fact>
+    Public Sub SplashShowsTitleAndVersionThenTheMainFormHoldsTheNewTestament()
+        Using splash As New frmSplashScreen()
+            splash.Show()
+            Assert.Equal(Title, splash.lblMyApplicationTitle.Text)
+            Assert.Equal(Version, splash.lblMyVersion.Text)
+        End Using
+        Using f = Game()
+            Dim books = Tiles(f).Select(Function(l) CStr(l.Tag)).ToArray()
+            Assert.Equal(27, books.Length)
+            Assert.Equal(books.OrderBy(Function(b) b, StringComparer.CurrentCulture), books)
+            Assert.Equal("Nový zákon", f.Label1.Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub HelpOpensFromTheMenuAndTheToolStrip()
+        Using f = Game()
+            For Each item As ToolStripItem In New ToolStripItem() {f.IndexToolStripMenuItem, f.ToolStripButton4}
+                Dim help As frmHelp = Nothing
+                WhenShown(Function(x) TypeOf x Is frmHelp, Sub(x)
+                                                               help = x
+                                                               help.btnOK.PerformClick()
+                                                           End Sub)
+                item.PerformClick()
+                Assert.Contains("abecedním pořadí", help.rtbHelp.Text)
+                Assert.Equal(DialogResult.OK, help.DialogResult)
+            Next
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub AboutShowsTitleAndVersion()
+        Using f = Game()
+            Dim shown As String() = Nothing
+            WhenShown(Function(x) TypeOf x Is frmAbout, Sub(x)
+                                                            Dim about = DirectCast(x, frmAbout)
+                                                            shown = {about.lblMyApplicationTitle.Text, about.lblMyVersion.Text}
+                                                            about.btnOK.PerformClick()
+                                                        End Sub)
+            f.AboutToolStripMenuItem.PerformClick()
+            Assert.Equal({Title, Version}, shown)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub BooksDialogListsBothTestamentsInBiblicalOrder()
+        Using f = Game()
+            For Each item As ToolStripItem In New ToolStripItem() {f.KnihyToolStripMenuItem, f.ToolStripButton3}
+                Dim books As frmOBibli = Nothing
+                WhenShown(Function(x) TypeOf x Is frmOBibli, Sub(x)
+                                                                 books = x
+                                                                 books.btnOK.PerformClick()
+                                                             End Sub)
+                item.PerformClick()
+                Assert.Equal(f.BookArrayOT.Skip(1), books.rtbOT.Lines)
+                Assert.Equal(f.BookArrayNT.Skip(1), books.rtbNT.Lines)
+                Assert.Equal(39, books.rtbOT.Lines.Length)
+                Assert.Equal(DialogResult.OK, books.DialogResult)
+            Next
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ExitEndsTheMessageLoop()
+        Dim f As New frmMainMDI()
+        Dim reason As CloseReason = CloseReason.None
+        AddHandler f.FormClosing, Sub(s, e) reason = e.CloseReason
+        WhenShown(Function(x) x Is f, Sub(x) f.ExitToolStripMenuItem.PerformClick())
+        ' Should Exit fail, the form is closed after a while so that the run still ends.
+        Dim guard As New Timer With {.Interval = 5000}
+        AddHandler guard.Tick, Sub() f.Close()
+        guard.Start()
+        Application.Run(f)
+        guard.Dispose()
+        Assert.Equal(CloseReason.ApplicationExitCall, reason)
+    End Sub
+
+End Class
