@@ -25,7 +25,7 @@ Public Class RoundTests
             AssertRound(f, 39, "Starý zákon")
             f.ToolStripLabel2.PerformClick()
             AssertRound(f, 27, "Nový zákon")
-            ' A new round starts over, with the clock stopped.
+            ' A new round starts over: the book placed in the first one counts again.
             Assert.Equal(0, f.Choose)
             Raise(Tile(f, "Matouš"), "Click")
             AssertPlaced(f, "Matouš", 1)

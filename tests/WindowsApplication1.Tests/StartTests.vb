@@ -24,12 +24,7 @@ Public Class StartTests
     Public Sub HelpOpensFromTheMenuAndTheToolStrip()
         Using f = Game()
             For Each item As ToolStripItem In New ToolStripItem() {f.IndexToolStripMenuItem, f.ToolStripButton4}
-                Dim help As frmHelp = Nothing
-                WhenShown(Function(x) TypeOf x Is frmHelp, Sub(x)
-                                                               help = x
-                                                               help.btnOK.PerformClick()
-                                                           End Sub)
-                item.PerformClick()
+                Dim help = OpenAndConfirm(Of frmHelp)(item)
                 Assert.Contains("abecedním pořadí", help.rtbHelp.Text)
                 Assert.Equal(DialogResult.OK, help.DialogResult)
             Next
@@ -39,14 +34,9 @@ Public Class StartTests
     <Fact>
     Public Sub AboutShowsTitleAndVersion()
         Using f = Game()
-            Dim shown As String() = Nothing
-            WhenShown(Function(x) TypeOf x Is frmAbout, Sub(x)
-                                                            Dim about = DirectCast(x, frmAbout)
-                                                            shown = {about.lblMyApplicationTitle.Text, about.lblMyVersion.Text}
-                                                            about.btnOK.PerformClick()
-                                                        End Sub)
-            f.AboutToolStripMenuItem.PerformClick()
-            Assert.Equal({Title, Version}, shown)
+            Dim about = OpenAndConfirm(Of frmAbout)(f.AboutToolStripMenuItem)
+            Assert.Equal(Title, about.lblMyApplicationTitle.Text)
+            Assert.Equal(Version, about.lblMyVersion.Text)
         End Using
     End Sub
 
@@ -54,12 +44,7 @@ Public Class StartTests
     Public Sub BooksDialogListsBothTestamentsInBiblicalOrder()
         Using f = Game()
             For Each item As ToolStripItem In New ToolStripItem() {f.KnihyToolStripMenuItem, f.ToolStripButton3}
-                Dim books As frmOBibli = Nothing
-                WhenShown(Function(x) TypeOf x Is frmOBibli, Sub(x)
-                                                                 books = x
-                                                                 books.btnOK.PerformClick()
-                                                             End Sub)
-                item.PerformClick()
+                Dim books = OpenAndConfirm(Of frmOBibli)(item)
                 Assert.Equal(f.BookArrayOT.Skip(1), books.rtbOT.Lines)
                 Assert.Equal(f.BookArrayNT.Skip(1), books.rtbNT.Lines)
                 Assert.Equal(39, books.rtbOT.Lines.Length)

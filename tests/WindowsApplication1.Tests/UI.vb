@@ -50,4 +50,15 @@ Friend Module UI
         t.Start()
     End Sub
 
+    ' Opens a dialog through a menu or tool-strip item and closes it with its OK button.
+    Function OpenAndConfirm(Of T As Form)(ByVal item As ToolStripItem) As T
+        Dim shown As T = Nothing
+        WhenShown(Function(x) TypeOf x Is T, Sub(x)
+                                                  shown = x
+                                                  shown.AcceptButton.PerformClick()
+                                              End Sub)
+        item.PerformClick()
+        Return shown
+    End Function
+
 End Module
