@@ -1,14 +1,5 @@
 Public Class RoundTests
 
-    Private Shared Sub AssertRound(ByVal f As frmMainMDI, ByVal count As Integer, ByVal part As String)
-        Dim tiles = UI.Tiles(f)
-        Dim books = tiles.Select(Function(l) CStr(l.Tag)).ToArray()
-        Assert.Equal(count, books.Length)
-        Assert.Equal(books.OrderBy(Function(b) b, StringComparer.CurrentCulture), books)
-        Assert.All(tiles, Sub(l) Assert.Equal(200 + f.vshift, l.Top))
-        Assert.Equal(part, f.Label1.Text)
-    End Sub
-
     Private Shared Sub AssertPlaced(ByVal f As frmMainMDI, ByVal book As String, ByVal slot As Integer)
         Assert.Equal(New Point(10 + (slot - 1) * (f.ButtW + f.Spac), 50 + f.vshift), Tile(f, book).Location)
     End Sub

@@ -13,10 +13,7 @@ Public Class StartTests
             Assert.Equal(Version, splash.lblMyVersion.Text)
         End Using
         Using f = Game()
-            Dim books = Tiles(f).Select(Function(l) CStr(l.Tag)).ToArray()
-            Assert.Equal(27, books.Length)
-            Assert.Equal(books.OrderBy(Function(b) b, StringComparer.CurrentCulture), books)
-            Assert.Equal("Nový zákon", f.Label1.Text)
+            AssertRound(f, 27, "Nový zákon")
         End Using
     End Sub
 

@@ -38,6 +38,16 @@ Friend Module UI
         Return f.Controls.OfType(Of Label)().Single(Function(l) book.Equals(l.Tag))
     End Function
 
+    ' A fresh round: the part's tiles in alphabetical order along the bottom row.
+    Sub AssertRound(ByVal f As frmMainMDI, ByVal count As Integer, ByVal part As String)
+        Dim tiles = UI.Tiles(f)
+        Dim books = tiles.Select(Function(l) CStr(l.Tag)).ToArray()
+        Assert.Equal(count, books.Length)
+        Assert.Equal(books.OrderBy(Function(b) b, StringComparer.CurrentCulture), books)
+        Assert.All(tiles, Sub(l) Assert.Equal(200 + f.vshift, l.Top))
+        Assert.Equal(part, f.Label1.Text)
+    End Sub
+
     Sub WhenShown(ByVal match As Func(Of Form, Boolean), ByVal answer As Action(Of Form))
         Dim t As New Timer With {.Interval = 50}
         AddHandler t.Tick, Sub()
