@@ -316,9 +316,14 @@ Public Class frmMainMDI
                     ' Timer1_Tick last wrote it. That text changes once per second, so it can
                     ' trail the finishing moment by up to a second.
                     MsgBox("Gratuluji! Váš " & Me.ToolStripStatusLabel1.Text, MsgBoxStyle.Information)
-                    ' Clear removes the tiles and the designer controls alike. InitializeComponent
-                    ' then recreates and re-adds the designer controls, and because the fields are
-                    ' WithEvents, the Handles clauses attach to the new instances.
+                    ' The old timers, tiles and designer controls are disposed, since Clear only
+                    ' removes them. InitializeComponent then recreates and re-adds the designer
+                    ' controls, and because the fields are WithEvents, the Handles clauses attach to
+                    ' the new instances.
+                    components.Dispose()
+                    For Each ctr As Control In Me.Controls.OfType(Of Control).ToArray()
+                        ctr.Dispose()
+                    Next
                     Me.Controls.Clear()
                     Me.InitializeComponent()
                     m_Location.X = 5
@@ -491,6 +496,12 @@ Public Class frmMainMDI
 
     Private Sub ToolStripMenuItem1_Click(ByVal sender As System.Object, _
                                         ByVal e As System.EventArgs) Handles ToolStripMenuItem1.Click
+        ' InitializeComponent puts new timers and controls in the fields, so the old ones,
+        ' running or not, are disposed first.
+        components.Dispose()
+        For Each ctr As Control In Me.Controls.OfType(Of Control).ToArray()
+            ctr.Dispose()
+        Next
         Me.Controls.Clear()
         InitializeComponent()
         m_Location.X = 5
@@ -505,6 +516,12 @@ Public Class frmMainMDI
 
     Private Sub ToolStripMenuItem2_Click(ByVal sender As System.Object, _
                                         ByVal e As System.EventArgs) Handles ToolStripMenuItem2.Click
+        ' InitializeComponent puts new timers and controls in the fields, so the old ones,
+        ' running or not, are disposed first.
+        components.Dispose()
+        For Each ctr As Control In Me.Controls.OfType(Of Control).ToArray()
+            ctr.Dispose()
+        Next
         Me.Controls.Clear()
         InitializeComponent()
         m_Location.X = 5
