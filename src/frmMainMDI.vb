@@ -756,6 +756,13 @@ Public Class frmMainMDI
         'Dispose
         gradientBrush.Dispose()
         textBrush.Dispose()
+        textFont.Dispose()
+        whitePen.Dispose()
+        greyPen.Dispose()
+        BluePen.Dispose()
+        blackPen.Dispose()
+        shadowPen.Dispose()
+        frametripen.Dispose()
     End Sub
 
     Private Sub myPictureBoxHandler_Click(ByVal sender As Object, _
