@@ -320,10 +320,7 @@ Public Class frmMainMDI
                     ' removes them. InitializeComponent then recreates and re-adds the designer
                     ' controls, and because the fields are WithEvents, the Handles clauses attach to
                     ' the new instances.
-                    components.Dispose()
-                    For Each ctr As Control In Me.Controls.OfType(Of Control).ToArray()
-                        ctr.Dispose()
-                    Next
+                    DisposeComponentsAndControls()
                     Me.Controls.Clear()
                     Me.InitializeComponent()
                     m_Location.X = 5
@@ -494,14 +491,18 @@ Public Class frmMainMDI
         Me.Timer3.Enabled = False
     End Sub
 
-    Private Sub ToolStripMenuItem1_Click(ByVal sender As System.Object, _
-                                        ByVal e As System.EventArgs) Handles ToolStripMenuItem1.Click
-        ' InitializeComponent puts new timers and controls in the fields, so the old ones,
-        ' running or not, are disposed first.
+    Private Sub DisposeComponentsAndControls()
+        ' InitializeComponent puts new timers and controls in the fields, so the old ones, running
+        ' or not, are disposed first; Controls.Clear only removes them.
         components.Dispose()
         For Each ctr As Control In Me.Controls.OfType(Of Control).ToArray()
             ctr.Dispose()
         Next
+    End Sub
+
+    Private Sub ToolStripMenuItem1_Click(ByVal sender As System.Object, _
+                                        ByVal e As System.EventArgs) Handles ToolStripMenuItem1.Click
+        DisposeComponentsAndControls()
         Me.Controls.Clear()
         InitializeComponent()
         m_Location.X = 5
@@ -516,12 +517,7 @@ Public Class frmMainMDI
 
     Private Sub ToolStripMenuItem2_Click(ByVal sender As System.Object, _
                                         ByVal e As System.EventArgs) Handles ToolStripMenuItem2.Click
-        ' InitializeComponent puts new timers and controls in the fields, so the old ones,
-        ' running or not, are disposed first.
-        components.Dispose()
-        For Each ctr As Control In Me.Controls.OfType(Of Control).ToArray()
-            ctr.Dispose()
-        Next
+        DisposeComponentsAndControls()
         Me.Controls.Clear()
         InitializeComponent()
         m_Location.X = 5
