@@ -695,70 +695,59 @@ Public Class frmMainMDI
         End If
     End Sub
 
-    Public Sub kresli(ByVal x As PaintEventArgs, ByVal MyText As [String], ByVal MyColor As Color)
+    Public Sub kresli(ByVal e As PaintEventArgs, ByVal MyText As String, ByVal MyColor As Color)
         ' Gradient button from Microsoft forum originally overriden OnPaint event
         Dim gradientBrush As Drawing2D.LinearGradientBrush
         Dim textFont As New Font(New FontFamily("Microsoft Sans Serif"), 8.0F, FontStyle.Bold, GraphicsUnit.Point)
 
-        Dim buttonWidth As Single = ButtW
-        Dim buttonHeight As Single = ButtH
         Dim textBrush As New SolidBrush(Color.White)
-        Dim colorcov As Color = Nothing
+        Dim paleColor As Color = Nothing
         ' Colours match by named-colour identity, so an equal ARGB value built with Color.FromArgb
         ' falls to Case Else. DodgerBlue, used for one Old Testament group, has no partner here
         ' and gets WhiteSmoke.
         Select Case MyColor
             Case Color.Red
-                colorcov = Color.Pink
+                paleColor = Color.Pink
             Case Color.DarkBlue
-                colorcov = Color.LightSkyBlue
+                paleColor = Color.LightSkyBlue
             Case Color.DarkViolet
-                colorcov = Color.LightCyan
+                paleColor = Color.LightCyan
             Case Color.ForestGreen
-                colorcov = Color.Chartreuse
+                paleColor = Color.Chartreuse
             Case Color.DarkOrange
-                colorcov = Color.LightYellow
+                paleColor = Color.LightYellow
             Case Else
-                colorcov = Color.WhiteSmoke
+                paleColor = Color.WhiteSmoke
         End Select
         ' The gradient runs diagonally from the pale partner at the top left to the base colour at
         ' the bottom right. It is sized by ButtW and ButtH rather than by the control.
         gradientBrush = New Drawing2D.LinearGradientBrush( _
-        New Point(0, 0), New Point(ButtW, ButtH), colorcov, MyColor)
-        x.Graphics.FillRectangle(gradientBrush, 0, 0, ButtW, ButtH)
-        Dim dx As Single = 0
-        Dim dy As Single = buttonHeight
+        New Point(0, 0), New Point(ButtW, ButtH), paleColor, MyColor)
+        e.Graphics.FillRectangle(gradientBrush, 0, 0, ButtW, ButtH)
         ' Moving the origin to the bottom left and rotating by 270 degrees makes x run upwards and
         ' y run to the right. Text therefore reads bottom to top, and the lines below swap ButtW
         ' and ButtH.
-        x.Graphics.TranslateTransform(dx, dy)
+        e.Graphics.TranslateTransform(0, ButtH)
 
         ' Rotate graphics transformation matrix
-        x.Graphics.RotateTransform(270)    '…skutečnost překlopení; 
+        e.Graphics.RotateTransform(270)    '…skutečnost překlopení; 
         Dim whitePen As Pen = New Pen(Color.White, 1)
-        Dim greyPen As Pen = New Pen(Color.WhiteSmoke, 1)
-        Dim BluePen As Pen = New Pen(Color.Gray, 1)
-        Dim blackPen As Pen = New Pen(Color.Black, 1)
+        Dim whiteSmokePen As Pen = New Pen(Color.WhiteSmoke, 1)
+        Dim grayPen As Pen = New Pen(Color.Gray, 1)
 
-        Dim shadowPen As Pen = New Pen(Color.FromArgb(40, 255, 0, 0), 18)
-        Dim frametripen As Pen = New Pen(Color.Black, 1)
-
-        x.Graphics.DrawLine(greyPen, 0, 0, ButtH, 0)
-        x.Graphics.DrawLine(whitePen, ButtH, 0, ButtH, ButtW)
-        x.Graphics.DrawLine(BluePen, 1, ButtW - 1, ButtH, ButtW - 1)
-        x.Graphics.DrawLine(BluePen, 1, 1, 1, ButtW - 1)
+        e.Graphics.DrawLine(whiteSmokePen, 0, 0, ButtH, 0)
+        e.Graphics.DrawLine(whitePen, ButtH, 0, ButtH, ButtW)
+        e.Graphics.DrawLine(grayPen, 1, ButtW - 1, ButtH, ButtW - 1)
+        e.Graphics.DrawLine(grayPen, 1, 1, 1, ButtW - 1)
         ' The text starts 2 px above the bottom edge and 5 px in from the left.
-        x.Graphics.DrawString(MyText, textFont, textBrush, 2, 5)
+        e.Graphics.DrawString(MyText, textFont, textBrush, 2, 5)
         'Dispose
         gradientBrush.Dispose()
         textBrush.Dispose()
         textFont.Dispose()
         whitePen.Dispose()
-        greyPen.Dispose()
-        BluePen.Dispose()
-        blackPen.Dispose()
-        shadowPen.Dispose()
-        frametripen.Dispose()
+        whiteSmokePen.Dispose()
+        grayPen.Dispose()
     End Sub
 
     Private Sub myPictureBoxHandler_Click(ByVal sender As Object, _
