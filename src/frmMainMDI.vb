@@ -135,13 +135,13 @@ Public Class frmMainMDI
         Me.Label1.Visible = True
 
         Me.Label2.Size = New Size(((ButtHHor + Spac) * BookArray.Length) - 15, 20)
-        Me.Label2.Location = New Size(5, 161 + vshift)
+        Me.Label2.Location = New Point(5, 161 + vshift)
         Me.Label2.Text = "Pořadí knih dle Bible"
-        Me.Label3.Location = New Size(5, 311 + vshift)
+        Me.Label3.Location = New Point(5, 311 + vshift)
         Me.Label3.Size = Me.Label2.Size
         Me.Label3.Text = "Pořadí knih dle abecedy"
         Me.Label1.Size = Me.Label2.Size
-        Me.Label1.Location = New Size(5, 26 + vshift)
+        Me.Label1.Location = New Point(5, 26 + vshift)
         Me.Label1.TextAlign = ContentAlignment.MiddleCenter
         Me.Label1.AutoSize = False
         Me.ToolStripStatusLabel1.Enabled = True
@@ -607,7 +607,6 @@ Public Class frmMainMDI
     End Sub
     Private Sub btnAddPictureBoxHorizontal()
         ' Each time btnAddPictureBoxHorizontal is called, the m_ControlCount is incremented.
-        Dim sirkaFrameHorizont As Integer = 1
         Array.Copy(BookArray, SortBookArray, BookArray.Length)
         Array.Sort(SortBookArray)
 
@@ -766,19 +765,19 @@ Public Class frmMainMDI
 
     Public Sub Gradient()
         ' definujeme šířku a výšku pro vykreslování
-        Dim iHeight As Integer = Me.Width
+        Dim iWidth As Integer = Me.Width
         Dim iGradientEndPointY As Integer = Me.Height
         Dim formGraphics As Graphics = Me.CreateGraphics()
 
         ' uděláme barevný přechod
         Dim lgb As New System.Drawing.Drawing2D.LinearGradientBrush _
             (New System.Drawing.Point(0, 0), _
-            New System.Drawing.Point(iHeight, iGradientEndPointY), _
+            New System.Drawing.Point(iWidth, iGradientEndPointY), _
                     System.Drawing.Color.FromArgb(190, 190, 190), _
                     System.Drawing.Color.WhiteSmoke)
 
         ' vyplníme obdélník barevným přechodem
-        formGraphics.FillRectangle(lgb, 0, 0, iHeight, iGradientEndPointY)
+        formGraphics.FillRectangle(lgb, 0, 0, iWidth, iGradientEndPointY)
         formGraphics.Dispose()
     End Sub
 
@@ -794,7 +793,7 @@ Public Class frmMainMDI
         ChildForm.Show()
     End Sub
 
-    Private Sub ExitToolsStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitToolStripMenuItem.Click
+    Private Sub ExitToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitToolStripMenuItem.Click
         Application.Exit()
     End Sub
 

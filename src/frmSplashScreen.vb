@@ -1,6 +1,6 @@
 Public NotInheritable Class frmSplashScreen
 
-    Private Sub SplashScreen1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmSplashScreen_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Me.BackColor = Color.White
         ' Replaces the designer placeholder label texts with the title and version that frmMainMDI
