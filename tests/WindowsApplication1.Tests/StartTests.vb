@@ -1,5 +1,3 @@
-Imports System.Reflection
-
 Public Class StartTests
 
     Private ReadOnly Title As String = GetType(frmMainMDI).Assembly.GetCustomAttribute(Of AssemblyTitleAttribute)().Title

@@ -1,5 +1,3 @@
-Imports System.Reflection
-
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 ' Drives the forms as a user would: events go through the controls' own On... methods, and a
